@@ -1,0 +1,3 @@
+Public Class frmTimer
+
+End Class
