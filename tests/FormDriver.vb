@@ -1,0 +1,99 @@
+Imports System.Collections.Generic
+Imports System.IO
+
+' The forms share WINDIR, the registry and one message loop: the tests run one at a time.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' What the tests need to drive the forms as a user would: a Windows directory of their own,
+''' answers to the dialogs that the forms open, and a record of what reaches xdg-open.
+''' </summary>
+Friend Module FormDriver
+
+    ''' <summary>A new, empty folder that the setting WINDIR names.</summary>
+    Public Function NewWindowsDir() As String
+        Dim strDir As String = "/tmp/plg-" & Guid.NewGuid().ToString("N").Substring(0, 8)
+        Directory.CreateDirectory(strDir)
+        Environment.SetEnvironmentVariable("WINDIR", strDir)
+        Return strDir
+    End Function
+
+    ''' <summary>
+    ''' Runs action; each modal dialog that opens meanwhile is handed to answer, which must close it.
+    ''' Returns the dialogs in the order they opened.
+    ''' </summary>
+    Public Function Answering(ByVal action As Action, ByVal answer As Action(Of Form)) As List(Of Form)
+        Dim seen As New List(Of Form)
+        Dim tmrAnswer As New Timer
+        tmrAnswer.Interval = 50
+        AddHandler tmrAnswer.Tick, Sub()
+                                       For Each frm As Form In Application.OpenForms
+                                           If frm.Modal AndAlso frm.Visible AndAlso Not seen.Contains(frm) Then
+                                               seen.Add(frm)
+                                               answer(frm)
+                                               Exit For
+                                           End If
+                                       Next
+                                   End Sub
+        tmrAnswer.Start()
+        Try
+            action()
+        Finally
+            tmrAnswer.Stop()
+        End Try
+        Return seen
+    End Function
+
+    ''' <summary>Answers every dialog with its button of that name or text.</summary>
+    Public Function Pressing(ByVal action As Action, ByVal strButton As String) As List(Of Form)
+        Return Answering(action, Sub(frm) Press(frm, strButton))
+    End Function
+
+    Public Sub Press(ByVal parent As Control, ByVal strButton As String)
+        FindControl(Of Button)(parent, Function(btn) btn.Visible AndAlso (btn.Name = strButton OrElse btn.Text.Replace("&", "") = strButton)).PerformClick()
+    End Sub
+
+    Public Function FindControl(Of T As Control)(ByVal parent As Control, ByVal match As Func(Of T, Boolean)) As T
+        For Each ctl As Control In parent.Controls
+            If TypeOf ctl Is T AndAlso match(DirectCast(ctl, T)) Then Return DirectCast(ctl, T)
+            Dim found As T = FindControl(Of T)(ctl, match)
+            If found IsNot Nothing Then Return found
+        Next
+        Return Nothing
+    End Function
+
+    ''' <summary>Handles the messages of this thread for a while.</summary>
+    Public Sub Pump(ByVal intMilliseconds As Integer)
+        Dim dtUntil As DateTime = DateTime.Now.AddMilliseconds(intMilliseconds)
+        Do While DateTime.Now < dtUntil
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        Loop
+    End Sub
+
+    ''' <summary>
+    ''' Puts an xdg-open first on PATH that writes each address it gets to a file, and returns that
+    ''' file's path.
+    ''' </summary>
+    Public Function RecordLinks(ByVal strWindowsDir As String) As String
+        Dim strBin As String = Path.Combine(strWindowsDir, "bin")
+        Dim strRecord As String = Path.Combine(strWindowsDir, "opened.txt")
+        Directory.CreateDirectory(strBin)
+        File.WriteAllText(Path.Combine(strBin, "xdg-open"), "#!/bin/sh" & vbLf & "echo ""$1"" >> " & strRecord & vbLf)
+        Process.Start("chmod", "+x " & Path.Combine(strBin, "xdg-open")).WaitForExit()
+        Environment.SetEnvironmentVariable("PATH", strBin & ":" & Environment.GetEnvironmentVariable("PATH"))
+        Return strRecord
+    End Function
+
+    ''' <summary>The addresses recorded so far, after waiting up to five seconds for count of them.</summary>
+    Public Function Opened(ByVal strRecord As String, ByVal intCount As Integer) As String()
+        Dim dtUntil As DateTime = DateTime.Now.AddSeconds(5)
+        Dim lines() As String = {}
+        Do
+            If File.Exists(strRecord) Then lines = File.ReadAllLines(strRecord)
+            If lines.Length >= intCount OrElse DateTime.Now > dtUntil Then Return lines
+            Threading.Thread.Sleep(50)
+        Loop
+    End Function
+
+End Module
