@@ -44,13 +44,25 @@ Friend Module FormDriver
         Return seen
     End Function
 
-    ''' <summary>Answers every dialog with its button of that name or text.</summary>
-    Public Function Pressing(ByVal action As Action, ByVal strButton As String) As List(Of Form)
-        Return Answering(action, Sub(frm) Press(frm, strButton))
+    ''' <summary>Answers every dialog with the first of the buttons, by name or text, that it shows.</summary>
+    Public Function Pressing(ByVal action As Action, ByVal ParamArray buttons() As String) As List(Of Form)
+        Return Answering(action, Sub(frm) Press(frm, buttons))
     End Function
 
-    Public Sub Press(ByVal parent As Control, ByVal strButton As String)
-        FindControl(Of Button)(parent, Function(btn) btn.Visible AndAlso (btn.Name = strButton OrElse btn.Text.Replace("&", "") = strButton)).PerformClick()
+    Public Sub Press(ByVal parent As Control, ByVal ParamArray buttons() As String)
+        For Each strButton As String In buttons
+            Dim btnFound As Button = FindControl(Of Button)(parent, Function(btn) btn.Visible AndAlso (btn.Name = strButton OrElse btn.Text.Replace("&", "") = strButton))
+            If btnFound IsNot Nothing Then
+                btnFound.PerformClick()
+                Exit Sub
+            End If
+        Next
+    End Sub
+
+    ''' <summary>Answers a file dialog with a path, as typed into its file name box.</summary>
+    Public Sub Choose(ByVal dlg As Form, ByVal strFile As String)
+        FindControl(Of ComboBox)(dlg, Function(cbo) cbo.GetType() Is GetType(ComboBox) AndAlso cbo.DropDownStyle = ComboBoxStyle.DropDown).Text = strFile
+        Press(dlg, "Open")
     End Sub
 
     Public Function FindControl(Of T As Control)(ByVal parent As Control, ByVal match As Func(Of T, Boolean)) As T
