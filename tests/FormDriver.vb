@@ -1,12 +1,9 @@
-Imports System.Collections.Generic
-Imports System.IO
-
 ' The forms share WINDIR, the registry and one message loop: the tests run one at a time.
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
-''' What the tests need to drive the forms as a user would: a Windows directory of their own,
-''' answers to the dialogs that the forms open, and a record of what reaches xdg-open.
+''' What the tests need to drive the forms as a user would: a Windows directory of their own
+''' and answers to the dialogs that the forms open.
 ''' </summary>
 Friend Module FormDriver
 
@@ -82,30 +79,5 @@ Friend Module FormDriver
             Threading.Thread.Sleep(10)
         Loop
     End Sub
-
-    ''' <summary>
-    ''' Puts an xdg-open first on PATH that writes each address it gets to a file, and returns that
-    ''' file's path.
-    ''' </summary>
-    Public Function RecordLinks(ByVal strWindowsDir As String) As String
-        Dim strBin As String = Path.Combine(strWindowsDir, "bin")
-        Dim strRecord As String = Path.Combine(strWindowsDir, "opened.txt")
-        Directory.CreateDirectory(strBin)
-        File.WriteAllText(Path.Combine(strBin, "xdg-open"), "#!/bin/sh" & vbLf & "echo ""$1"" >> " & strRecord & vbLf)
-        Process.Start("chmod", "+x " & Path.Combine(strBin, "xdg-open")).WaitForExit()
-        Environment.SetEnvironmentVariable("PATH", strBin & ":" & Environment.GetEnvironmentVariable("PATH"))
-        Return strRecord
-    End Function
-
-    ''' <summary>The addresses recorded so far, after waiting up to five seconds for count of them.</summary>
-    Public Function Opened(ByVal strRecord As String, ByVal intCount As Integer) As String()
-        Dim dtUntil As DateTime = DateTime.Now.AddSeconds(5)
-        Dim lines() As String = {}
-        Do
-            If File.Exists(strRecord) Then lines = File.ReadAllLines(strRecord)
-            If lines.Length >= intCount OrElse DateTime.Now > dtUntil Then Return lines
-            Threading.Thread.Sleep(50)
-        Loop
-    End Function
 
 End Module

@@ -1,6 +1,3 @@
-Imports System.IO
-Imports System.Reflection
-Imports Microsoft.Win32
 Imports ParentalLockGuard
 
 Public Class InternetSpyTests
@@ -26,7 +23,7 @@ Public Class InternetSpyTests
         frm.txtAddInBlackList.Text = "games.example"
         frm.btnAddInBlackList.PerformClick()
         frm.txtAddInBlackList.Text = "chat.example"
-        GetType(Control).GetMethod("OnKeyUp", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(frm.txtAddInBlackList, {New KeyEventArgs(Keys.Enter)})
+        GetType(Control).GetMethod("OnKeyUp", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(frm.txtAddInBlackList, {New KeyEventArgs(Keys.Enter)})
         Assert.Equal({"games.example", "chat.example"}, Items(frm.lstBlackList))
         Assert.Equal("", frm.txtAddInBlackList.Text)
         frm.lstBlackList.SelectedIndex = 0

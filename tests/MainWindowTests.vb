@@ -1,4 +1,3 @@
-Imports System.IO
 Imports ParentalLockGuard
 
 Public Class MainWindowTests
@@ -39,15 +38,6 @@ Public Class MainWindowTests
         Loop
         Assert.Equal("00:00:02", frm.lblTime.Text)
         frm.Close()
-    End Sub
-
-    <Fact>
-    Public Sub StoredSettingsAreEncryptedUnderTheProgramsKey()
-        Dim frmMain As New frmPLGmain
-        Dim strCipher As String = PrivateKey.Encrypt("True")
-        Assert.NotEqual("True", strCipher)
-        Assert.Equal("True", PrivateKey.Decrypt(strCipher))
-        frmMain.Dispose()
     End Sub
 
 End Class

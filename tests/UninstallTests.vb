@@ -1,5 +1,3 @@
-Imports System.IO
-Imports Microsoft.Win32
 Imports Uninstall
 
 Public Class UninstallTests

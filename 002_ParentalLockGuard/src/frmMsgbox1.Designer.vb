@@ -103,7 +103,7 @@ Partial Class frmMsgbox1
         Me.MinimizeBox = False
         Me.Name = "frmMsgbox1"
         Me.ShowInTaskbar = False
-        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.ResumeLayout(False)
 
     End Sub

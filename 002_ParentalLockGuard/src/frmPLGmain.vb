@@ -1,5 +1,3 @@
-Imports System.IO
-
 ''' <summary>
 ''' Main window of the guard. It opens each settings screen and the timer window and, when it
 ''' closes, adds the start and stop time of this run to PLG_Log.dat, which frmLog reads back.

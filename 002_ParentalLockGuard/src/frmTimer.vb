@@ -4,8 +4,8 @@ Public Class frmTimer
     Private WithEvents tmrClock As New System.Windows.Forms.Timer
 
     Private Sub frmTimer_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' Mono draws no text in a label lower than its font's line, so the label takes that height.
-        lblTime.Height = Math.Max(lblTime.Height, lblTime.Font.Height)
+        ' Mono draws no text in a label lower than the text's line, so the label takes the height it needs.
+        lblTime.Height = Math.Max(lblTime.Height, lblTime.PreferredHeight)
         dtOpened = DateTime.Now
         tmrClock.Interval = 1000
         tmrClock.Start()

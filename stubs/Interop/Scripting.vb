@@ -1,7 +1,6 @@
 ' Stand-in for the Windows Scripting Runtime (Scripting.FileSystemObject): only the drives and
 ' their serial numbers. Drive C:\ is this machine's root file system; its serial number is the
 ' first 8 hex digits of /etc/machine-id. Any other drive is missing and throws, as on Windows.
-Imports System.IO
 
 Namespace Scripting
 
