@@ -12,6 +12,8 @@ Public Class FileLockTests
         Dim frmMain As New frmPLGmain
         Dim frm As New frmFileLock
         frm.Show()
+        ' The dialog opens where the user last browsed, as Mono remembers it; the test starts it here.
+        frm.OpenFileDialog1.InitialDirectory = strDir
 
         Answering(AddressOf frm.btnAdd.PerformClick, Sub(dlg) Press(dlg, "Cancel"))
         Assert.Empty(frm.ListBoxFiles.Items)
