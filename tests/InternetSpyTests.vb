@@ -40,12 +40,12 @@ Public Class InternetSpyTests
     <Fact>
     Public Sub ViewedAndBlockedPagesAreShownAndPutTheirAddressInTheBrowseBox()
         Dim strDir As String = NewWindowsDir()
-        File.WriteAllLines(Path.Combine(strDir, "PLG_WhiteList.dat"), {"10:00@http://news.example", "10:05@http://school.example"})
-        File.WriteAllLines(Path.Combine(strDir, "PLG_BlockedList.dat"), {"10:10@http://games.example"})
+        File.WriteAllLines(Path.Combine(strDir, "PLG_WhiteList.dat"), {"10:00@ http://news.example", "10:05@ http://school.example"})
+        File.WriteAllLines(Path.Combine(strDir, "PLG_BlockedList.dat"), {"10:10@ http://games.example"})
         Dim frmMain As New frmPLGmain
         Dim frm As frmInternetSpy = OpenSpy()
 
-        Assert.Equal({"10:00@http://news.example", "10:05@http://school.example"}, Items(frm.lstWhiteList))
+        Assert.Equal({"10:00@ http://news.example", "10:05@ http://school.example"}, Items(frm.lstWhiteList))
         frm.lstWhiteList.SelectedIndex = 1
         Assert.Equal("http://school.example", frm.txtBrowseUrl.Text)
         frm.lstBlockedUrls.SelectedIndex = 0

@@ -404,10 +404,11 @@ Public Class frmInternetSpy
             Dim start As Integer
             Dim url As String
 
-            ' InStr is 1-based and returns 0 when there is no "@", so as a 0-based start it points
-            ' just past the "@": for "x@y", InStr gives 2 and url is "y". With no "@", the whole
-            ' entry is the url.
-            start = InStr(lstWhiteList.SelectedItem.ToString, "@", CompareMethod.Text)
+            ' InStr is 1-based and returns 0 when there is no "@", so start skips the "@" and the
+            ' one character after it. For "x@ y", InStr gives 2, start is 3 and url is "y". With
+            ' no "@", start is 1 and only the first character is dropped. An "@" in the last place
+            ' makes start exceed the length, and Substring throws.
+            start = InStr(lstWhiteList.SelectedItem.ToString, "@", CompareMethod.Text) + 1
             url = lstWhiteList.SelectedItem.ToString.Substring(start)
 
             txtBrowseUrl.Text = url
@@ -419,7 +420,7 @@ Public Class frmInternetSpy
             Dim start As Integer
             Dim url As String
 
-            start = InStr(lstBlockedUrls.SelectedItem.ToString, "@", CompareMethod.Text)
+            start = InStr(lstBlockedUrls.SelectedItem.ToString, "@", CompareMethod.Text) + 1
             url = lstBlockedUrls.SelectedItem.ToString.Substring(start)
 
             txtBrowseUrl.Text = url
