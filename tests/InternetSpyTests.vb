@@ -22,9 +22,9 @@ Public Class InternetSpyTests
         Assert.Empty(frm.lstBlackList.Items)
         frm.txtAddInBlackList.Text = "games.example"
         frm.btnAddInBlackList.PerformClick()
-        frm.txtAddInBlackList.Text = "chat.example"
+        frm.txtAddInBlackList.Text = "chat.example/?q=a,b"
         GetType(Control).GetMethod("OnKeyUp", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(frm.txtAddInBlackList, {New KeyEventArgs(Keys.Enter)})
-        Assert.Equal({"games.example", "chat.example"}, Items(frm.lstBlackList))
+        Assert.Equal({"games.example", "chat.example/?q=a,b"}, Items(frm.lstBlackList))
         Assert.Equal("", frm.txtAddInBlackList.Text)
         frm.lstBlackList.SelectedIndex = 0
         Assert.Equal("games.example", frm.txtBrowseUrl.Text)
@@ -32,8 +32,8 @@ Public Class InternetSpyTests
         frm.btnSave.PerformClick()
         Assert.Empty(Pressing(AddressOf frm.Close, "btnNo"))
 
-        Assert.Equal({"chat.example"}, File.ReadAllLines(Path.Combine(strDir, "PLG_BlackList.dat")))
-        Assert.Equal({"chat.example"}, Items(OpenSpy().lstBlackList))
+        Assert.Equal({"chat.example/?q=a,b"}, File.ReadAllLines(Path.Combine(strDir, "PLG_BlackList.dat")))
+        Assert.Equal({"chat.example/?q=a,b"}, Items(OpenSpy().lstBlackList))
         frmMain.Dispose()
     End Sub
 

@@ -18,9 +18,10 @@ Public Class LogTests
 
     <Fact>
     Public Sub LogListsEachRunWithItsLengthTheTotalAndTheNumberOfRuns()
-        WriteLog(Run(10, 0, 0), Run(10, 45, 30), Run(11, 0, 0), Run(12, 0, 0))
+        ' The last start has no stop yet: it makes no row and no error.
+        WriteLog(Run(10, 0, 0), Run(10, 45, 30), Run(11, 0, 0), Run(12, 0, 0), Run(13, 0, 0))
         Dim frm As New frmLog
-        frm.Show()
+        Assert.Empty(Pressing(AddressOf frm.Show, "OK"))
 
         Assert.Equal({Run(10, 0, 0), Run(11, 0, 0)}, Column(frm, 0))
         Assert.Equal({"00:45:30", "01:00:00"}, Column(frm, 2))

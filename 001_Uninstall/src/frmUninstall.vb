@@ -34,22 +34,22 @@ Public Class frmUninstall
 
         proclist = Process.GetProcesses()
 
-        ' One Try wraps the whole loop. If one Kill throws, the remaining processes are not
-        ' checked. OK is written once per killed process, and nothing follows the label when none
-        ' match.
-        Try
-            Dim loopproc As Process
-            For Each loopproc In proclist
+        ' Each process has its own Try, so one that has exited or denies access is reported as
+        ' Failed and the remaining processes are still checked. OK is written once per killed
+        ' process, and nothing follows the label when none match.
+        Dim loopproc As Process
+        For Each loopproc In proclist
+            Try
                 ' Only the first 12 characters of the process name are compared. Any process whose
                 ' name starts with ParentalLock is killed, not just ParentalLockGuard.
                 If (Mid(loopproc.ProcessName, 1, 12) = "ParentalLock") Then
                     loopproc.Kill()
                     txtUninstallProcess.AppendText("OK" & vbNewLine)
                 End If
-            Next loopproc
-        Catch
-            txtUninstallProcess.AppendText("Failed" & vbNewLine)
-        End Try
+            Catch
+                txtUninstallProcess.AppendText("Failed" & vbNewLine)
+            End Try
+        Next loopproc
     End Sub
 
     Private Function WindowsDir() As String
@@ -139,6 +139,7 @@ Public Class frmUninstall
 
         Try
             regkey3.DeleteValue("Win32chk")
+            regkey3.Close()
             txtUninstallProcess.AppendText("OK" & vbNewLine)
         Catch
             txtUninstallProcess.AppendText("Failed" & vbNewLine)
@@ -151,6 +152,7 @@ Public Class frmUninstall
 
         Try
             regkey4.DeleteValue("Win32chk")
+            regkey4.Close()
             txtUninstallProcess.AppendText("OK" & vbNewLine)
         Catch
             txtUninstallProcess.AppendText("Failed" & vbNewLine)
@@ -164,6 +166,7 @@ Public Class frmUninstall
 
         Try
             regkey5.DeleteValue("Pd")
+            regkey5.Close()
             txtUninstallProcess.AppendText("OK" & vbNewLine)
         Catch
             txtUninstallProcess.AppendText("Failed" & vbNewLine)

@@ -68,15 +68,16 @@ Partial Public Class frmFileLock
             FileOpen(FileNumber, strFileLockList, OpenMode.Input)
 
             Do While Not EOF(FileNumber)
-                ' Input reads back the names that SaveFileLockList writes, one per line.
-                Input(FileNumber, FileReaded)
+                ' LineInput reads back each name whole, as SaveFileLockList writes it, one per line.
+                FileReaded = LineInput(FileNumber)
                 If Not isInList(ListBoxFiles, FileReaded) Then
                     ListBoxFiles.Items.Add(FileReaded)
                 End If
             Loop
-            FileClose(FileNumber)
         Catch
             MsgBox("There was an error:" & vbCrLf & Err.Number & vbCrLf & Err.Description, MsgBoxStyle.Critical, "Parental Lock Guard ERROR Detector")
+        Finally
+            FileClose(FileNumber)
         End Try
     End Sub
 
@@ -85,15 +86,17 @@ Partial Public Class frmFileLock
         If File.Exists(strFileLockList) Then File.Delete(strFileLockList)
 
         Try
-            Dim sw As StreamWriter = File.CreateText(strFileLockList)
+            ' Using closes the file on the error path too.
+            Using sw As StreamWriter = File.CreateText(strFileLockList)
 
-            Dim I As Short
-            For I = 0 To CType(ListBoxFiles.Items.Count - 1, Short)
-                sw.WriteLine(ListBoxFiles.Items(I).ToString)
-            Next
+                Dim I As Short
+                For I = 0 To CType(ListBoxFiles.Items.Count - 1, Short)
+                    sw.WriteLine(ListBoxFiles.Items(I).ToString)
+                Next
 
-            sw.Flush()
-            sw.Close()
+                sw.Flush()
+                sw.Close()
+            End Using
         Catch
             MsgBox("There was an error:" & vbCrLf & Err.Number & vbCrLf & Err.Description, MsgBoxStyle.Critical, "Parental Lock Guard ERROR Detector")
         End Try
@@ -151,6 +154,7 @@ Partial Public Class frmFileLock
 
         ' Unchecked is stored as "False"; Checked and Indeterminate both become "True".
         reg.SetValue("Enabled", PrivateKey.Encrypt(CStr(CBool(chkEnable.CheckState))))
+        reg.Close()
     End Sub
 
     Private Sub ReadRegFileLockValue()
@@ -161,6 +165,7 @@ Partial Public Class frmFileLock
             ' A missing key, a failed decrypt or an unparsable value all fall to the Catch, which
             ' leaves the lock off.
             Dim strVal As Boolean = CType(PrivateKey.Decrypt(CType(RegKey.GetValue("Enabled"), String)), Boolean)
+            RegKey.Close()
 
             chkEnable.Checked = strVal
         Catch

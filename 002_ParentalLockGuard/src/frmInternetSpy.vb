@@ -83,20 +83,19 @@ Public Class frmInternetSpy
                 Dim tmp As String
 
                 While EOF(fInt16) = False
-                    ' Input splits fields at commas as well as at line ends and strips enclosing
-                    ' quotes, so an entry written by SaveBlackList with a comma in it reads back
-                    ' as several entries.
-                    Input(fInt16, tmp)
+                    ' LineInput reads each line whole, as SaveBlackList writes it, so an entry
+                    ' with a comma or quotes in it reads back as it was saved.
+                    tmp = LineInput(fInt16)
                     ' Duplicates are dropped only while reading. AddInBlackList does not check, so
                     ' a repeated entry is saved and then collapsed on the next load.
                     If isInList(lstBlackList, tmp) = False Then
                         lstBlackList.Items.Add(tmp)
                     End If
                 End While
-
-                FileClose(fInt16)
             Catch
                 MsgBox("There was an error:" + vbNewLine + CStr(Err.Number) + vbNewLine + Err.Description, MsgBoxStyle.Critical, "Parental Lock Guard ERROR Detector")
+            Finally
+                FileClose(fInt16)
             End Try
         End If
     End Function
@@ -111,14 +110,16 @@ Public Class frmInternetSpy
         'Variables
         Dim fInt16 As Int16
         Try
-            Dim sw As StreamWriter = File.CreateText(strPathBlackList)
-            ' The Int16 counter limits this loop to 32767 items. More than that overflows into the
-            ' Catch below.
-            For fInt16 = 0 To lstBlackList.Items.Count - 1
-                sw.WriteLine(lstBlackList.Items.Item(fInt16).ToString)
-            Next
-            sw.Flush()
-            sw.Close()
+            ' Using closes the file on the error path too, so a later save or delete can reach it.
+            Using sw As StreamWriter = File.CreateText(strPathBlackList)
+                ' The Int16 counter limits this loop to 32767 items. More than that overflows into the
+                ' Catch below.
+                For fInt16 = 0 To lstBlackList.Items.Count - 1
+                    sw.WriteLine(lstBlackList.Items.Item(fInt16).ToString)
+                Next
+                sw.Flush()
+                sw.Close()
+            End Using
         Catch
             MsgBox("There was an error:" + vbNewLine + CStr(Err.Number) + vbNewLine + Err.Description, MsgBoxStyle.Critical, "Parental Lock Guard ERROR Detector")
         End Try
@@ -140,10 +141,10 @@ Public Class frmInternetSpy
                     ' Viewed entries are added as read, duplicates included.
                     lstWhiteList.Items.Add(tmp)
                 End While
-
-                FileClose(fInt16)
             Catch
                 MsgBox("There was an error:" + vbNewLine + CStr(Err.Number) + vbNewLine + Err.Description, MsgBoxStyle.Critical, "Parental Lock Guard ERROR Detector")
+            Finally
+                FileClose(fInt16)
             End Try
         End If
     End Function
@@ -163,10 +164,10 @@ Public Class frmInternetSpy
                     Input(fInt16, tmp)
                     lstBlockedUrls.Items.Add(tmp)
                 End While
-
-                FileClose(fInt16)
             Catch
                 MsgBox("There was an error:" + vbNewLine + CStr(Err.Number) + vbNewLine + Err.Description, MsgBoxStyle.Critical, "Parental Lock Guard ERROR Detector")
+            Finally
+                FileClose(fInt16)
             End Try
         End If
     End Function
@@ -178,6 +179,7 @@ Public Class frmInternetSpy
         ' CBool of CheckState maps Unchecked (0) to False and both Checked (1) and Indeterminate
         ' (2) to True. CStr then stores "True" or "False".
         ReadReg.SetValue("Enabled", PrivateKey.Encrypt(CStr(CBool(chkEnable.CheckState))))
+        ReadReg.Close()
     End Sub
 
     Private Sub ReadRegInternetSpyValue()
@@ -189,6 +191,7 @@ Public Class frmInternetSpy
             RegKey = RegKey.OpenSubKey("Software\PLG\Ispy")
             'Set tweaks details
             strValue = PrivateKey.Decrypt(RegKey.GetValue("Enabled"))
+            RegKey.Close()
             ' The decrypted "True"/"False" text is converted to Boolean implicitly. A missing key,
             ' a failed decrypt or any other text falls to the Catch and leaves monitoring
             ' unchecked.
@@ -283,13 +286,13 @@ Public Class frmInternetSpy
     End Sub
 
     Private Sub EmptyBlackList()
-        ' If the file is absent the ListBox is left as it is, so unsaved additions remain.
+        ' The ListBox is cleared even when no file is saved yet, so unsaved additions go too.
+        lstBlackList.Items.Clear()
         If Not (File.Exists(strPathBlackList)) Then
             Exit Sub
         End If
 
         File.Delete(strPathBlackList)
-        lstBlackList.Items.Clear()
     End Sub
 
     Private Sub btnEmptyViewed_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEmptyViewed.Click
@@ -347,8 +350,8 @@ Public Class frmInternetSpy
         response = msgBox1.DialogResult
         If (response = DialogResult.Yes) Then
             EmptyBlackList()
-            ' Each Empty call deletes its file and clears its ListBox, and each skips both when
-            ' its own file is missing.
+            ' Each Empty call deletes its file and clears its ListBox. The viewed and blocked ones
+            ' skip both when their own file is missing.
             EmptyWhiteList()
             EmptyBlockedList()
             Dim msgBox2 As New frmMsgbox1

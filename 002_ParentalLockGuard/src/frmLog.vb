@@ -42,7 +42,8 @@ Public Class frmLog
         ' count is the number of runs.
         line = objReader.ReadLine()
         line2 = objReader.ReadLine()
-        If Not line Is Nothing Then
+        ' A start with no stop after it, as in a run not yet ended, makes no row.
+        If Not line Is Nothing AndAlso Not line2 Is Nothing Then
           ' Stop minus start, e.g. 10:00:00 to 10:45:30 gives 00:45:30; a line that is not a date
           ' goes to the Catch.
           tspTime = CDate(line2).Subtract(CDate(line)) 'time witch program run
