@@ -164,10 +164,10 @@ Partial Public Class frmFileLock
             RegKey = RegLocalMachineKey.OpenSubKey("Software\PLG\FileLock")
             ' A missing key, a failed decrypt or an unparsable value all fall to the Catch, which
             ' leaves the lock off.
-            Dim strVal As Boolean = CType(PrivateKey.Decrypt(CType(RegKey.GetValue("Enabled"), String)), Boolean)
+            Dim boolEnabled As Boolean = CType(PrivateKey.Decrypt(CType(RegKey.GetValue("Enabled"), String)), Boolean)
             RegKey.Close()
 
-            chkEnable.Checked = strVal
+            chkEnable.Checked = boolEnabled
         Catch
             chkEnable.Checked = False
         End Try

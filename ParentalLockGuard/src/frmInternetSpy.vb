@@ -73,19 +73,19 @@ Public Class frmInternetSpy
     ''' </summary>
     Private Function ReadBlackList()
         'Variables
-        Dim fInt16 As Short
+        Dim FileNumber As Short
 
         If File.Exists(strPathBlackList) Then
             'Reading in the header file
             Try
-                fInt16 = FreeFile()
-                FileOpen(fInt16, strPathBlackList, OpenMode.Input)
+                FileNumber = FreeFile()
+                FileOpen(FileNumber, strPathBlackList, OpenMode.Input)
                 Dim tmp As String
 
-                While EOF(fInt16) = False
+                While EOF(FileNumber) = False
                     ' LineInput reads each line whole, as SaveBlackList writes it, so an entry
                     ' with a comma or quotes in it reads back as it was saved.
-                    tmp = LineInput(fInt16)
+                    tmp = LineInput(FileNumber)
                     ' Duplicates are dropped only while reading. AddInBlackList does not check, so
                     ' a repeated entry is saved and then collapsed on the next load.
                     If isInList(lstBlackList, tmp) = False Then
@@ -95,7 +95,7 @@ Public Class frmInternetSpy
             Catch
                 MsgBox("There was an error:" + vbNewLine + CStr(Err.Number) + vbNewLine + Err.Description, MsgBoxStyle.Critical, "Parental Lock Guard ERROR Detector")
             Finally
-                FileClose(fInt16)
+                FileClose(FileNumber)
             End Try
         End If
     End Function
@@ -108,14 +108,14 @@ Public Class frmInternetSpy
         End If
 
         'Variables
-        Dim fInt16 As Int16
+        Dim I As Int16
         Try
             ' Using closes the file on the error path too, so a later save or delete can reach it.
             Using sw As StreamWriter = File.CreateText(strPathBlackList)
                 ' The Int16 counter limits this loop to 32767 items. More than that overflows into the
                 ' Catch below.
-                For fInt16 = 0 To lstBlackList.Items.Count - 1
-                    sw.WriteLine(lstBlackList.Items.Item(fInt16).ToString)
+                For I = 0 To lstBlackList.Items.Count - 1
+                    sw.WriteLine(lstBlackList.Items.Item(I).ToString)
                 Next
                 sw.Flush()
                 sw.Close()
@@ -127,47 +127,47 @@ Public Class frmInternetSpy
 
     Private Function ReadWhiteList()
         'Variables
-        Dim fInt16 As Short
+        Dim FileNumber As Short
 
         If File.Exists(strPathWhiteList) Then
             'Reading in the header file
             Try
-                fInt16 = FreeFile()
-                FileOpen(fInt16, strPathWhiteList, OpenMode.Input)
+                FileNumber = FreeFile()
+                FileOpen(FileNumber, strPathWhiteList, OpenMode.Input)
                 Dim tmp As String
 
-                While EOF(fInt16) = False
-                    Input(fInt16, tmp)
+                While EOF(FileNumber) = False
+                    Input(FileNumber, tmp)
                     ' Viewed entries are added as read, duplicates included.
                     lstWhiteList.Items.Add(tmp)
                 End While
             Catch
                 MsgBox("There was an error:" + vbNewLine + CStr(Err.Number) + vbNewLine + Err.Description, MsgBoxStyle.Critical, "Parental Lock Guard ERROR Detector")
             Finally
-                FileClose(fInt16)
+                FileClose(FileNumber)
             End Try
         End If
     End Function
 
     Private Function ReadBlockedList()
         'Variables
-        Dim fInt16 As Short
+        Dim FileNumber As Short
 
         If File.Exists(strPathBlockedList) Then
             'Reading in the header file
             Try
-                fInt16 = FreeFile()
-                FileOpen(fInt16, strPathBlockedList, OpenMode.Input)
+                FileNumber = FreeFile()
+                FileOpen(FileNumber, strPathBlockedList, OpenMode.Input)
                 Dim tmp As String
 
-                While EOF(fInt16) = False
-                    Input(fInt16, tmp)
+                While EOF(FileNumber) = False
+                    Input(FileNumber, tmp)
                     lstBlockedUrls.Items.Add(tmp)
                 End While
             Catch
                 MsgBox("There was an error:" + vbNewLine + CStr(Err.Number) + vbNewLine + Err.Description, MsgBoxStyle.Critical, "Parental Lock Guard ERROR Detector")
             Finally
-                FileClose(fInt16)
+                FileClose(FileNumber)
             End Try
         End If
     End Function
@@ -175,11 +175,11 @@ Public Class frmInternetSpy
     Private Sub WritteRegInternetSpyEnabled()
         ' Writing under LocalMachine needs write access to that hive. There is no Catch here, so a
         ' failure escapes to btnClose_Click before the form closes.
-        Dim ReadReg As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.LocalMachine.CreateSubKey("Software\PLG\Ispy")
+        Dim RegKey As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.LocalMachine.CreateSubKey("Software\PLG\Ispy")
         ' CBool of CheckState maps Unchecked (0) to False and both Checked (1) and Indeterminate
         ' (2) to True. CStr then stores "True" or "False".
-        ReadReg.SetValue("Enabled", PrivateKey.Encrypt(CStr(CBool(chkEnable.CheckState))))
-        ReadReg.Close()
+        RegKey.SetValue("Enabled", PrivateKey.Encrypt(CStr(CBool(chkEnable.CheckState))))
+        RegKey.Close()
     End Sub
 
     Private Sub ReadRegInternetSpyValue()
