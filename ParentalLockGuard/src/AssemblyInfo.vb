@@ -7,13 +7,13 @@ Public Class AssemblyInfo
 
     Public ReadOnly Property AsmName() As String
         Get
-            Return myType.Assembly.GetName().Name.ToString()
+            Return myType.Assembly.GetName().Name
         End Get
     End Property
 
     Public ReadOnly Property AsmFQName() As String
         Get
-            Return myType.Assembly.GetName().FullName.ToString()
+            Return myType.Assembly.GetName().FullName
         End Get
     End Property
 

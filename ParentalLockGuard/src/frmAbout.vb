@@ -40,7 +40,7 @@ Public Class frmAbout
         Dim myAssemblyInfo As New AssemblyInfo
 
         lblTitle.Text = myAssemblyInfo.Title
-        lblVersion.Text = String.Format(("Version {0}"), myAssemblyInfo.Version)
+        lblVersion.Text = String.Format("Version {0}", myAssemblyInfo.Version)
         lblCopyright.Text = myAssemblyInfo.Copyright
 
         btnRegister.Visible = False

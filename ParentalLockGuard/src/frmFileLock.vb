@@ -38,7 +38,7 @@ Partial Public Class frmFileLock
 
         ' The API returns the number of characters it wrote, so Mid drops the space padding;
         ' "C:\Windows" returns 10.
-        Return Mid$(strString, 1, CType(iReturn, Integer))
+        Return Mid$(strString, 1, iReturn)
 
     End Function
 

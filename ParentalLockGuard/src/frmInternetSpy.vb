@@ -37,7 +37,6 @@ Public Class frmInternetSpy
         Dim lpBuffer As String
         Dim nSize As Integer
         Dim r As Integer
-        Dim retStr As String
 
         ' GetWindowsDirectory returns the length it copied, and Mid cuts the padding off at that
         ' length. A return of 0 gives an empty string, so the list paths become just "\" and the
@@ -45,8 +44,7 @@ Public Class frmInternetSpy
         lpBuffer = Space(64)
         nSize = 64
         r = GetWindowsDirectory(lpBuffer, nSize)
-        retStr = Mid(lpBuffer, 1, r)
-        Return retStr
+        Return Mid(lpBuffer, 1, r)
     End Function
 
     ''' <summary>
@@ -431,8 +429,6 @@ Public Class frmInternetSpy
     End Sub
 
     Private Sub frmInternetSpy_Closing(ByVal sender As Object, ByVal e As CancelEventArgs) Handles MyBase.Closing
-        Dim boolSaveList As Boolean = True
-
         ' Files are hidden on every close, which is why SaveBlackList deletes before recreating.
         If System.IO.File.Exists(strPathBlackList) = True Then
             System.IO.File.SetAttributes(strPathBlackList, FileAttributes.Hidden)
@@ -444,7 +440,7 @@ Public Class frmInternetSpy
             System.IO.File.SetAttributes(strPathBlockedList, FileAttributes.Hidden)
         End If
         ' The prompt appears only while black list edits are unsaved. Answering No discards them.
-        If boolDirty = boolSaveList Then
+        If boolDirty Then
             Dim msgBox1 As New frmMsgbox1
             Dim response As New System.Windows.Forms.DialogResult
             msgBox1.Text = LocRM.GetString("strInternetSpy")
