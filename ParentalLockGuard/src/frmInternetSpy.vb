@@ -69,7 +69,7 @@ Public Class frmInternetSpy
     ''' Loads the saved black list into lstBlackList. A missing file leaves the list empty, and read
     ''' errors are shown in a message box.
     ''' </summary>
-    Private Function ReadBlackList()
+    Private Sub ReadBlackList()
         'Variables
         Dim FileNumber As Short
 
@@ -96,9 +96,9 @@ Public Class frmInternetSpy
                 FileClose(FileNumber)
             End Try
         End If
-    End Function
+    End Sub
 
-    Private Function SaveBlackList()
+    Private Sub SaveBlackList()
         ' Closing marks this file Hidden, and CreateText cannot overwrite a hidden file, so it is
         ' deleted first. If writing then fails, no list is left on disk.
         If File.Exists(strPathBlackList) Then
@@ -121,9 +121,9 @@ Public Class frmInternetSpy
         Catch
             MsgBox("There was an error:" + vbNewLine + CStr(Err.Number) + vbNewLine + Err.Description, MsgBoxStyle.Critical, "Parental Lock Guard ERROR Detector")
         End Try
-    End Function
+    End Sub
 
-    Private Function ReadWhiteList()
+    Private Sub ReadWhiteList()
         'Variables
         Dim FileNumber As Short
 
@@ -145,9 +145,9 @@ Public Class frmInternetSpy
                 FileClose(FileNumber)
             End Try
         End If
-    End Function
+    End Sub
 
-    Private Function ReadBlockedList()
+    Private Sub ReadBlockedList()
         'Variables
         Dim FileNumber As Short
 
@@ -168,7 +168,7 @@ Public Class frmInternetSpy
                 FileClose(FileNumber)
             End Try
         End If
-    End Function
+    End Sub
 
     Private Sub WritteRegInternetSpyEnabled()
         ' Writing under LocalMachine needs write access to that hive. There is no Catch here, so a
